@@ -1,0 +1,165 @@
+Public Class Form10
+
+    Dim aed, euch, wapda, dagg, mtype, pls As String
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Form1.Show()
+        ' The form is hidden rather than closed, so its selections are kept when it is shown
+        ' again.
+        Me.Hide()
+    End Sub
+
+    Private Sub Form10_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+
+
+    End Sub
+
+    Private Sub Form10_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        aed = "/MAKEITEM ITEM_"
+
+
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        ListBox4.Show()
+        ListBox3.Hide()
+
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        ListBox3.Show()
+        ListBox4.Hide()
+
+    End Sub
+
+
+    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
+        ' This handler also runs when the button is unchecked because China was picked. Checked =
+        ' True in the designer sets "EU_" at startup.
+        If (RadioButton1.Checked = True) Then
+            ListBox4.Show()
+            ListBox3.Hide()
+            ' The weapon choice is not reset here, so the last region's weapon stays in use until
+            ' a new one is picked.
+            euch = "EU_"
+        Else
+            ListBox3.Show()
+            ListBox4.Hide()
+            euch = "CH_"
+        End If
+
+    End Sub
+
+    Private Sub ListBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox4.SelectedIndexChanged
+        ' A cleared selection gives index -1, which matches no case and keeps the old value.
+        Select Case ListBox4.SelectedIndex + 1
+            Case 1
+                wapda = "SWORD_"
+            Case 2
+                wapda = "TSWORD_"
+            Case 3
+                wapda = "CROSSBOW_"
+            Case 4
+                wapda = "DAGGER_"
+            Case 5
+                wapda = "TSTAFF_"
+            Case 6
+                wapda = "HARP_"
+            Case 7
+                wapda = "STAFF_"
+            Case 8
+                wapda = "DARKSTAFF_"
+            Case 9
+                wapda = "SHIELD_"
+            Case 10
+                wapda = "AXE_"
+        End Select
+    End Sub
+
+    Private Sub ListBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox2.SelectedIndexChanged
+        Select Case ListBox2.SelectedIndex + 1
+            Case 1
+                dagg = "11_SET_A"
+                ListBox7.Hide()
+                ListBox6.Show()
+            Case 2
+                dagg = "11_SET_B"
+                ListBox6.Hide()
+                ListBox7.Show()
+        End Select
+    End Sub
+
+    Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
+        Dim plsone As Integer
+        plsone = ListBox1.SelectedIndex
+
+        ' Index 12 is "+255", which doesn't follow the index + 1 pattern, so it is written with
+        ' the same leading space by hand.
+        If plsone = 12 Then
+            pls = " 255"
+        Else
+            ' Str puts a leading space before a non-negative number, e.g. index 4 gives " 5". That
+            ' space separates the level from the item name.
+            pls = Str(ListBox1.SelectedIndex + 1)
+
+        End If
+    End Sub
+
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        TextBox1.Text = ""
+
+        ' Fields never picked are still Nothing, and & treats Nothing as an empty string, so that
+        ' part of the command is simply missing. Example: Euro, Dagger, Type A, Seal Of Nova, +5
+        ' gives "/MAKEITEM ITEM_EU_DAGGER_11_SET_A_RARE 5".
+        TextBox1.Text = aed & euch & wapda & dagg & mtype & pls
+
+    End Sub
+
+
+    Private Sub ListBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox3.SelectedIndexChanged
+        Select Case ListBox3.SelectedIndex + 1
+            Case 1
+                wapda = "SPEAR_"
+            Case 2
+                wapda = "BOW_"
+            Case 3
+                wapda = "TBLADE_"
+            Case 4
+                wapda = "SWORD_"
+            Case 5
+                wapda = "BLADE_"
+            Case 6
+                wapda = "SHIELD_"
+        End Select
+    End Sub
+
+    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub Form3_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
+
+    End Sub
+
+    Private Sub ListBox6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox6.SelectedIndexChanged
+        Select Case ListBox6.SelectedIndex + 1
+            Case 1
+                mtype = ""
+            Case 2
+                mtype = "_RARE"
+        End Select
+    End Sub
+
+    Private Sub ListBox7_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox7.SelectedIndexChanged
+        Select Case ListBox7.SelectedIndex + 1
+            Case 1
+                mtype = ""
+            Case 2
+                mtype = "_RARE"
+        End Select
+    End Sub
+End Class

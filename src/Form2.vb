@@ -1,0 +1,242 @@
+Public Class Form2
+    Dim aed As String
+    Dim euch As String
+    Dim wapda As String
+    Dim dagg As String
+    ''' <summary>
+    ''' Only row 1, slots 1 to 6 are used. They hold the six piece codes in the order Button4 prints
+    ''' them.
+    ''' </summary>
+    Dim mtype(1, 6) As String
+    Dim pls As String
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ListBox3.Show()
+        ListBox4.Hide()
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ListBox4.Show()
+        ListBox3.Hide()
+    End Sub
+
+    ''' <summary>
+    ''' The form is hidden rather than closed, so its selections survive a return visit.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Form1.Show()
+        Me.Hide()
+    End Sub
+
+    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' This prefix starts every generated line.
+        aed = "/MAKEITEM ITEM_"
+
+    End Sub
+
+    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
+        ListBox4.Show()
+        ListBox3.Hide()
+        euch = "CH_"
+    End Sub
+
+    ''' <summary>
+    ''' euch is set only here and in RadioButton2_CheckedChanged. Each handler also swaps which
+    ''' armor list is visible.
+    ''' </summary>
+    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
+        ListBox3.Show()
+        ListBox4.Hide()
+        euch = "EU_"
+    End Sub
+
+    ''' <summary>
+    ''' ListBox3 and ListBox4 produce identical codes. The region only reaches the output through
+    ''' euch.
+    ''' </summary>
+    Private Sub ListBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox3.SelectedIndexChanged
+
+        Select Case ListBox3.SelectedIndex + 1
+            Case 1
+                wapda = "M_CLOTHES_"
+            Case 2
+                wapda = "M_LIGHT_"
+            Case 3
+                wapda = "M_HEAVY_"
+            Case 4
+                wapda = "W_CLOTHES_"
+            Case 5
+                wapda = "W_LIGHT_"
+            Case 6
+                wapda = "W_HEAVY_"
+        End Select
+    End Sub
+
+    Private Sub ListBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox2.SelectedIndexChanged
+
+        ' Degrees are zero-padded to two digits, as in "03_".
+        Select Case ListBox2.SelectedIndex + 1
+            Case 1
+                dagg = "01_"
+                ListBox6.Hide()
+                ListBox5.Show()
+            Case 2
+                dagg = "02_"
+                ListBox6.Hide()
+                ListBox5.Show()
+            Case 3
+                dagg = "03_"
+                ListBox6.Hide()
+                ListBox5.Show()
+            Case 4
+                dagg = "04_"
+                ListBox6.Hide()
+                ListBox5.Show()
+            Case 5
+                dagg = "05_"
+                ListBox6.Hide()
+                ListBox5.Show()
+            Case 6
+                dagg = "06_"
+                ListBox6.Hide()
+                ListBox5.Show()
+            Case 7
+                dagg = "07_"
+                ListBox6.Hide()
+                ListBox5.Show()
+            Case 8
+                dagg = "08_"
+                ListBox6.Hide()
+                ListBox5.Show()
+            Case 9
+                dagg = "09_"
+                ListBox6.Hide()
+                ListBox5.Show()
+            Case 10
+                dagg = "10_"
+                ListBox6.Hide()
+                ListBox5.Show()
+            ' Degree 11 swaps the seal list for ListBox6. The mtype codes chosen from the hidden
+            ' list stay in place until a ListBox6 entry is picked.
+            Case 11
+                dagg = "11_"
+                ListBox5.Hide()
+                ListBox6.Show()
+
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Each case rewrites all six pieces together, so every output line has the same seal rarity.
+    ''' </summary>
+    Private Sub ListBox5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox5.SelectedIndexChanged
+
+        Select Case ListBox5.SelectedIndex + 1
+            Case 1
+                mtype(1, 1) = "HA_A"
+                mtype(1, 2) = "SA_A"
+                mtype(1, 3) = "BA_A"
+                mtype(1, 4) = "LA_A"
+                mtype(1, 5) = "FA_A"
+                mtype(1, 6) = "AA_A"
+            Case 2
+                mtype(1, 1) = "HA_A_RARE"
+                mtype(1, 2) = "SA_A_RARE"
+                mtype(1, 3) = "BA_A_RARE"
+                mtype(1, 4) = "LA_A_RARE"
+                mtype(1, 5) = "FA_A_RARE"
+                mtype(1, 6) = "AA_A_RARE"
+            Case 3
+                mtype(1, 1) = "HA_B_RARE"
+                mtype(1, 2) = "SA_B_RARE"
+                mtype(1, 3) = "BA_B_RARE"
+                mtype(1, 4) = "LA_B_RARE"
+                mtype(1, 5) = "FA_B_RARE"
+                mtype(1, 6) = "AA_B_RARE"
+            Case 4
+                mtype(1, 1) = "HA_C_RARE"
+                mtype(1, 2) = "SA_C_RARE"
+                mtype(1, 3) = "BA_C_RARE"
+                mtype(1, 4) = "LA_C_RARE"
+                mtype(1, 5) = "FA_C_RARE"
+                mtype(1, 6) = "AA_C_RARE"
+        End Select
+
+    End Sub
+
+    Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
+        ' Index 12 is the "+255" entry, so it cannot use the index + 1 rule. Str puts a leading
+        ' space before non-negative numbers, which separates the level from the item code: index 4
+        ' gives " 5", matching the literal " 255".
+        Select Case ListBox1.SelectedIndex
+            Case 12
+                pls = " 255"
+            Case Else
+                pls = Str(ListBox1.SelectedIndex + 1)
+
+        End Select
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        TextBox2.Text = ""
+
+
+        ' Example output line: "/MAKEITEM ITEM_EU_M_LIGHT_03_HA_A_RARE 7". A field with no
+        ' selection yet is Nothing and adds nothing to the line.
+        TextBox2.Text = aed & euch & wapda & dagg & mtype(1, 1) & pls & vbNewLine
+
+        TextBox2.Text = TextBox2.Text & aed & euch & wapda & dagg & mtype(1, 2) & pls & vbNewLine
+
+        TextBox2.Text = TextBox2.Text & aed & euch & wapda & dagg & mtype(1, 3) & pls & vbNewLine
+
+        TextBox2.Text = TextBox2.Text & aed & euch & wapda & dagg & mtype(1, 4) & pls & vbNewLine
+
+        TextBox2.Text = TextBox2.Text & aed & euch & wapda & dagg & mtype(1, 5) & pls & vbNewLine
+
+        TextBox2.Text = TextBox2.Text & aed & euch & wapda & dagg & mtype(1, 6) & pls
+
+    End Sub
+
+    Private Sub ListBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox4.SelectedIndexChanged
+        Select Case ListBox4.SelectedIndex + 1
+            Case 1
+                wapda = "M_CLOTHES_"
+            Case 2
+                wapda = "M_LIGHT_"
+            Case 3
+                wapda = "M_HEAVY_"
+            Case 4
+                wapda = "W_CLOTHES_"
+            Case 5
+                wapda = "W_LIGHT_"
+            Case 6
+                wapda = "W_HEAVY_"
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' These are the same codes as the first two ListBox5 cases. Only the shown list differs by
+    ''' degree.
+    ''' </summary>
+    Private Sub ListBox6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox6.SelectedIndexChanged
+
+        Select Case ListBox6.SelectedIndex + 1
+            Case 1
+                mtype(1, 1) = "HA_A"
+                mtype(1, 2) = "SA_A"
+                mtype(1, 3) = "BA_A"
+                mtype(1, 4) = "LA_A"
+                mtype(1, 5) = "FA_A"
+                mtype(1, 6) = "AA_A"
+            Case 2
+                mtype(1, 1) = "HA_A_RARE"
+                mtype(1, 2) = "SA_A_RARE"
+                mtype(1, 3) = "BA_A_RARE"
+                mtype(1, 4) = "LA_A_RARE"
+                mtype(1, 5) = "FA_A_RARE"
+                mtype(1, 6) = "AA_A_RARE"
+
+        End Select
+    End Sub
+
+End Class

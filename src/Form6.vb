@@ -1,0 +1,163 @@
+Public Class Form6
+    ''' <summary>
+    ''' Command fragments, each set only by its selection handler and joined in Button4_Click.
+    ''' </summary>
+    Dim aed, euch, wapda, dagg, mtype, pls As String
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ListBox3.Show()
+        ListBox4.Hide()
+
+
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ListBox4.Show()
+        ListBox3.Hide()
+
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Form1.Show()
+        Me.Hide()
+    End Sub
+
+    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        aed = "/MAKEITEM ITEM_"
+
+    End Sub
+
+    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
+        ListBox4.Show()
+        ListBox3.Hide()
+        euch = "CH_"
+    End Sub
+
+    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
+        ListBox3.Show()
+        ListBox4.Hide()
+        euch = "EU_"
+    End Sub
+
+    Private Sub ListBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox3.SelectedIndexChanged
+        ' With no selection the index is -1, giving 0, which matches no case and leaves wapda
+        ' unchanged.
+        Select Case ListBox3.SelectedIndex + 1
+            Case 1
+                wapda = "RING_"
+            Case 2
+                wapda = "EARRING_"
+            Case 3
+                wapda = "NECKLACE_"
+        End Select
+    End Sub
+
+    Private Sub ListBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox2.SelectedIndexChanged
+        Select Case ListBox2.SelectedIndex + 1
+            Case 1
+                dagg = "01_"
+                ListBox6.Hide()
+                ListBox5.Show()
+            Case 2
+                dagg = "02_"
+                ListBox6.Hide()
+                ListBox5.Show()
+            Case 3
+                dagg = "03_"
+                ListBox6.Hide()
+                ListBox5.Show()
+            Case 4
+                dagg = "04_"
+                ListBox6.Hide()
+                ListBox5.Show()
+            Case 5
+                dagg = "05_"
+                ListBox6.Hide()
+                ListBox5.Show()
+            Case 6
+                dagg = "06_"
+                ListBox6.Hide()
+                ListBox5.Show()
+            Case 7
+                dagg = "07_"
+                ListBox6.Hide()
+                ListBox5.Show()
+            Case 8
+                dagg = "08_"
+                ListBox6.Hide()
+                ListBox5.Show()
+            Case 9
+                dagg = "09_"
+                ListBox6.Hide()
+                ListBox5.Show()
+            Case 10
+                dagg = "10_"
+                ListBox6.Hide()
+                ListBox5.Show()
+            ' Degree 11 swaps in the Nova seal list. mtype keeps the last seal picked until a seal
+            ' is chosen in the visible list.
+            Case 11
+                dagg = "11_"
+                ListBox5.Hide()
+                ListBox6.Show()
+        End Select
+    End Sub
+
+    Private Sub ListBox5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox5.SelectedIndexChanged
+        Select Case ListBox5.SelectedIndex + 1
+            Case 1
+                mtype = "A"
+            Case 2
+                mtype = "A_RARE"
+            Case 3
+                mtype = "B_RARE"
+            Case 4
+                mtype = "C_RARE"
+        End Select
+    End Sub
+
+    Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
+        ' Index 12 is the "+255" entry, which does not follow the index + 1 pattern.
+        Select Case ListBox1.SelectedIndex
+            Case 12
+                pls = " 255"
+            Case Else
+                ' Str puts a leading space before a positive number, so index 4 gives " 5". That
+                ' space separates the plus level from the item code, just as in " 255".
+                pls = Str(ListBox1.SelectedIndex + 1)
+        End Select
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        TextBox2.Text = ""
+        ' Joins the fragments in a fixed order. Example: Euro, Eu Earring, Degree3, Seal Of Moon
+        ' and +5 give "/MAKEITEM ITEM_EU_EARRING_03_B_RARE 5". A fragment never selected is
+        ' Nothing and adds nothing.
+        TextBox2.Text = aed & euch & wapda & dagg & mtype & pls & vbNewLine
+    End Sub
+
+
+    ''' <summary>
+    ''' Same codes as the European list; only euch tells the variants apart.
+    ''' </summary>
+    Private Sub ListBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox4.SelectedIndexChanged
+        Select Case ListBox4.SelectedIndex + 1
+            Case 1
+                wapda = "RING_"
+            Case 2
+                wapda = "EARRING_"
+            Case 3
+                wapda = "NECKLACE_"
+        End Select
+    End Sub
+
+    Private Sub ListBox6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox6.SelectedIndexChanged
+        ' Seal Of Nova yields the same code as Seal Of Star.
+        Select Case ListBox6.SelectedIndex + 1
+            Case 1
+                mtype = "A"
+            Case 2
+                mtype = "A_RARE"
+        End Select
+    End Sub
+End Class
