@@ -139,7 +139,7 @@ Public Class Form3
         Select Case ListBox5.SelectedIndex + 1
 
             Case 1
-                mtype = "A "
+                mtype = "A"
             Case 2
                 mtype = "A_RARE"
             Case 3
