@@ -1,3 +1,6 @@
+' Every test starts the program, and its forms are shared by the whole process.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Runs the program as its Sub Main does and works its forms as a user does: buttons by their
 ''' text, picks from the lists that are shown.
@@ -64,4 +67,19 @@ Friend Module User
         Click(screen, "Get Code")
         Return screen.Controls.OfType(Of TextBox)().Single().Text
     End Function
+
+    ''' <summary>
+    ''' The names of the lists that are shown, in order.
+    ''' </summary>
+    Function ShownLists(ByVal screen As Form) As String()
+        Return screen.Controls.OfType(Of ListBox)().Where(Function(l) l.Visible).Select(Function(l) l.Name).OrderBy(Function(n) n).ToArray()
+    End Function
+
+    ''' <summary>
+    ''' Asserts that one shown list stands in place of another.
+    ''' </summary>
+    Sub AssertSwapped(ByVal before() As String, ByVal after() As String)
+        Assert.Equal(before.Length, after.Length)
+        Assert.NotEqual(before, after)
+    End Sub
 End Module
