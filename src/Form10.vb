@@ -38,16 +38,18 @@ Public Class Form10
 
     Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
         ' This handler also runs when the button is unchecked because China was picked. Checked =
-        ' True in the designer sets "EU_" at startup.
+        ' True in the designer sets "EU_" at startup. The weapon in use is the one the shown list
+        ' shows, or none.
+        wapda = Nothing
         If (RadioButton1.Checked = True) Then
             ListBox4.Show()
             ListBox3.Hide()
-            ' The weapon choice is not reset here, so the last region's weapon stays in use until
-            ' a new one is picked.
+            ListBox4_SelectedIndexChanged(ListBox4, e)
             euch = "EU_"
         Else
             ListBox3.Show()
             ListBox4.Hide()
+            ListBox3_SelectedIndexChanged(ListBox3, e)
             euch = "CH_"
         End If
 
@@ -90,6 +92,9 @@ Public Class Form10
                 ListBox6.Hide()
                 ListBox7.Show()
         End Select
+        ' The seal in use is the one the shown seal list shows, or none.
+        mtype = Nothing
+        If ListBox7.Visible Then ListBox7_SelectedIndexChanged(ListBox7, e) Else ListBox6_SelectedIndexChanged(ListBox6, e)
     End Sub
 
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged

@@ -42,6 +42,9 @@ Public Class Form13
         ListBox4.Show()
         ListBox3.Hide()
         euch = "CH_"
+        ' The armor in use is the one the shown list shows, or none.
+        wapda = Nothing
+        ListBox4_SelectedIndexChanged(ListBox4, e)
     End Sub
 
     Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
@@ -49,6 +52,9 @@ Public Class Form13
         ListBox3.Show()
         ListBox4.Hide()
         euch = "EU_"
+        ' The armor in use is the one the shown list shows, or none.
+        wapda = Nothing
+        ListBox3_SelectedIndexChanged(ListBox3, e)
     End Sub
 
     Private Sub ListBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox3.SelectedIndexChanged
@@ -71,8 +77,7 @@ Public Class Form13
 
     Private Sub ListBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox2.SelectedIndexChanged
         ' Both types use "11_". The choice only decides whether ListBox6 (set A) or ListBox7 (set
-        ' B) is shown, and both sit in the same spot. mtype keeps its old names until an item is
-        ' picked in the shown list.
+        ' B) is shown, and both sit in the same spot.
         Select Case ListBox2.SelectedIndex + 1
             Case 1
                 dagg = "11_"
@@ -83,6 +88,9 @@ Public Class Form13
                 ListBox6.Hide()
                 ListBox7.Show()
         End Select
+        ' The seal in use is the one the shown seal list shows, or none.
+        ReDim mtype(1, 6)
+        If ListBox7.Visible Then ListBox7_SelectedIndexChanged_1(ListBox7, e) Else ListBox6_SelectedIndexChanged(ListBox6, e)
     End Sub
 
     Private Sub ListBox7_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -27,15 +27,19 @@ Public Class Form15
 
     Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
 
+        ' The ring, earring or necklace in use is the one the shown list shows, or none.
+        wapda = Nothing
         If RadioButton1.Checked Then
             ListBox4.Show()
             ListBox3.Hide()
+            ListBox4_SelectedIndexChanged(ListBox4, e)
             euch = "EU_"
         Else
             ' RadioButton2 has no handler, so the China case runs here when RadioButton1 is
             ' unchecked.
             ListBox3.Show()
             ListBox4.Hide()
+            ListBox3_SelectedIndexChanged(ListBox3, e)
             euch = "CH_"
         End If
 
@@ -55,8 +59,7 @@ Public Class Form15
     End Sub
 
     Private Sub ListBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox2.SelectedIndexChanged
-        ' ListBox6 and ListBox7 share one spot and both set mtype, so switching set keeps the last
-        ' rarity.
+        ' ListBox6 and ListBox7 share one spot and both set mtype.
         Select Case ListBox2.SelectedIndex + 1
             Case 1
                 dagg = "11_SET_A"
@@ -67,6 +70,9 @@ Public Class Form15
                 ListBox6.Hide()
                 ListBox7.Show()
         End Select
+        ' The seal in use is the one the shown seal list shows, or none.
+        mtype = Nothing
+        If ListBox7.Visible Then ListBox7_SelectedIndexChanged(ListBox7, e) Else ListBox6_SelectedIndexChanged(ListBox6, e)
     End Sub
 
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged

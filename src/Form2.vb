@@ -38,6 +38,9 @@ Public Class Form2
         ListBox4.Show()
         ListBox3.Hide()
         euch = "CH_"
+        ' The armor in use is the one the shown list shows, or none.
+        wapda = Nothing
+        ListBox4_SelectedIndexChanged(ListBox4, e)
     End Sub
 
     ''' <summary>
@@ -48,11 +51,14 @@ Public Class Form2
         ListBox3.Show()
         ListBox4.Hide()
         euch = "EU_"
+        ' The armor in use is the one the shown list shows, or none.
+        wapda = Nothing
+        ListBox3_SelectedIndexChanged(ListBox3, e)
     End Sub
 
     ''' <summary>
-    ''' ListBox3 and ListBox4 produce identical codes. The region only reaches the output through
-    ''' euch.
+    ''' ListBox3 and ListBox4 produce identical codes. The region reaches the output through euch
+    ''' and through which list is shown.
     ''' </summary>
     Private Sub ListBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox3.SelectedIndexChanged
 
@@ -116,14 +122,16 @@ Public Class Form2
                 dagg = "10_"
                 ListBox6.Hide()
                 ListBox5.Show()
-            ' Degree 11 swaps the seal list for ListBox6. The mtype codes chosen from the hidden
-            ' list stay in place until a ListBox6 entry is picked.
+            ' Degree 11 swaps the seal list for ListBox6.
             Case 11
                 dagg = "11_"
                 ListBox5.Hide()
                 ListBox6.Show()
 
         End Select
+        ' The seal in use is the one the shown seal list shows, or none.
+        ReDim mtype(1, 6)
+        If ListBox6.Visible Then ListBox6_SelectedIndexChanged(ListBox6, e) Else ListBox5_SelectedIndexChanged(ListBox5, e)
     End Sub
 
     ''' <summary>

@@ -37,15 +37,19 @@ Public Class Form3
     ''' clicks. Handling only this button covers both families.
     ''' </summary>
     Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
+        ' The weapon in use is the one the shown list shows, or none.
+        wapda = Nothing
         If RadioButton1.Checked = True Then
             ListBox4.Show()
             ListBox3.Hide()
+            ListBox4_SelectedIndexChanged(ListBox4, e)
 
             euch = "EU_"
 
         Else
             ListBox3.Show()
             ListBox4.Hide()
+            ListBox3_SelectedIndexChanged(ListBox3, e)
 
             euch = "CH_"
         End If
@@ -86,8 +90,7 @@ Public Class Form3
     Private Sub ListBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox2.SelectedIndexChanged
         Select Case ListBox2.SelectedIndex + 1
 
-            ' Degree 11 swaps ListBox5 for ListBox6 at the same spot. mtype keeps whatever value
-            ' the last-used seal list set.
+            ' Degree 11 swaps ListBox5 for ListBox6 at the same spot.
             Case 1
                 dagg = "01_"
                 ListBox6.Hide()
@@ -133,6 +136,9 @@ Public Class Form3
                 ListBox5.Hide()
                 ListBox6.Show()
         End Select
+        ' The seal in use is the one the shown seal list shows, or none.
+        mtype = Nothing
+        If ListBox6.Visible Then ListBox6_SelectedIndexChanged(ListBox6, e) Else ListBox5_SelectedIndexChanged(ListBox5, e)
     End Sub
 
     Private Sub ListBox5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox5.SelectedIndexChanged

@@ -31,12 +31,18 @@ Public Class Form6
         ListBox4.Show()
         ListBox3.Hide()
         euch = "CH_"
+        ' The item in use is the one the shown list shows, or none.
+        wapda = Nothing
+        ListBox4_SelectedIndexChanged(ListBox4, e)
     End Sub
 
     Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
         ListBox3.Show()
         ListBox4.Hide()
         euch = "EU_"
+        ' The item in use is the one the shown list shows, or none.
+        wapda = Nothing
+        ListBox3_SelectedIndexChanged(ListBox3, e)
     End Sub
 
     Private Sub ListBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox3.SelectedIndexChanged
@@ -94,13 +100,15 @@ Public Class Form6
                 dagg = "10_"
                 ListBox6.Hide()
                 ListBox5.Show()
-            ' Degree 11 swaps in the Nova seal list. mtype keeps the last seal picked until a seal
-            ' is chosen in the visible list.
+            ' Degree 11 swaps in the Nova seal list.
             Case 11
                 dagg = "11_"
                 ListBox5.Hide()
                 ListBox6.Show()
         End Select
+        ' The seal in use is the one the shown seal list shows, or none.
+        mtype = Nothing
+        If ListBox6.Visible Then ListBox6_SelectedIndexChanged(ListBox6, e) Else ListBox5_SelectedIndexChanged(ListBox5, e)
     End Sub
 
     Private Sub ListBox5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox5.SelectedIndexChanged

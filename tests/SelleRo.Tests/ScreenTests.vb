@@ -14,8 +14,11 @@ Public Class ScreenTests
                   Pick(screen, "Male Light Armor", "Degree3", "Seal Of Moon", "+7")
                   Assert.Equal(ArmorLines("EU_M_LIGHT_03_", "_B_RARE 7"), GetCode(screen))
                   Click(screen, "China")
+                  Assert.Equal(ArmorLines("CH_03_", "_B_RARE 7"), GetCode(screen))
                   Pick(screen, "Female Armor", "Degree11", "Seal Of Nova", "+255")
                   Assert.Equal(ArmorLines("CH_W_HEAVY_11_", "_A_RARE 255"), GetCode(screen))
+                  Pick(screen, "Degree3")
+                  Assert.Equal(ArmorLines("CH_W_HEAVY_03_", "_B_RARE 255"), GetCode(screen))
               End Sub)
     End Sub
 
@@ -39,6 +42,9 @@ Public Class ScreenTests
                   Dim screen = Open(menu, "Accessory")
                   Pick(screen, "Eu Earring", "Degree3", "Seal Of Moon", "+5")
                   Assert.Equal("/MAKEITEM ITEM_EU_EARRING_03_B_RARE 5" & vbCrLf, GetCode(screen))
+                  Pick(screen, "Degree11")
+                  Click(screen, "China")
+                  Assert.Equal("/MAKEITEM ITEM_CH_11_ 5" & vbCrLf, GetCode(screen))
               End Sub)
     End Sub
 
@@ -49,6 +55,7 @@ Public Class ScreenTests
                   Pick(screen, "Dagger", "Type A", "Seal Of Nova", "+5")
                   Assert.Equal("/MAKEITEM ITEM_EU_DAGGER_11_SET_A_RARE 5", GetCode(screen))
                   Click(screen, "China")
+                  Assert.Equal("/MAKEITEM ITEM_CH_11_SET_A_RARE 5", GetCode(screen))
                   Pick(screen, "Bow", "Type B", "Normal", "+1")
                   Assert.Equal("/MAKEITEM ITEM_CH_BOW_11_SET_B 1", GetCode(screen))
               End Sub)
@@ -60,6 +67,8 @@ Public Class ScreenTests
                   Dim screen = Open(menu, "Legendary Armors")
                   Pick(screen, "Male Light Armor", "Type A", "Normal", "+5")
                   Assert.Equal(ArmorLines("EU_M_LIGHT_11_", "_SET_A 5"), GetCode(screen))
+                  Pick(screen, "Type B", "Seal Of Nova", "Type A")
+                  Assert.Equal(ArmorLines("EU_M_LIGHT_11_", "_SET_A 5"), GetCode(screen))
               End Sub)
     End Sub
 
@@ -69,6 +78,8 @@ Public Class ScreenTests
                   Dim screen = Open(menu, "Legendary Accessories")
                   Pick(screen, "Ring", "Type A", "Seal Of Nova", "+5")
                   Assert.Equal("/MAKEITEM ITEM_EU_RING_11_SET_A_RARE 5", GetCode(screen))
+                  Pick(screen, "Type B")
+                  Assert.Equal("/MAKEITEM ITEM_EU_RING_11_SET_B 5", GetCode(screen))
               End Sub)
     End Sub
 
