@@ -146,7 +146,7 @@ Public Class Form10
 
     End Sub
 
-    Private Sub Form3_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
+    Private Sub Form10_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
 
     End Sub
 

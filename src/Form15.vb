@@ -109,7 +109,7 @@ Public Class Form15
 
     End Sub
 
-    Private Sub Form3_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Validating
+    Private Sub Form15_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Validating
 
     End Sub
 

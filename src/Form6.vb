@@ -22,7 +22,7 @@ Public Class Form6
         Me.Hide()
     End Sub
 
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         aed = "/MAKEITEM ITEM_"
 
     End Sub
