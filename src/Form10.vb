@@ -1,6 +1,6 @@
 Public Class Form10
 
-    Dim aed, euch, wapda, dagg, mtype, pls As String
+    Dim command, euch, wapda, dagg, mtype, pls As String
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Form1.Show()
@@ -16,7 +16,7 @@ Public Class Form10
 
     Private Sub Form10_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        aed = "/MAKEITEM ITEM_"
+        command = "/MAKEITEM ITEM_"
 
 
     End Sub
@@ -120,7 +120,7 @@ Public Class Form10
         ' Fields never picked are still Nothing, and & treats Nothing as an empty string, so that
         ' part of the command is simply missing. Example: Euro, Dagger, Type A, Seal Of Nova, +5
         ' gives "/MAKEITEM ITEM_EU_DAGGER_11_SET_A_RARE 5".
-        TextBox1.Text = aed & euch & wapda & dagg & mtype & pls
+        TextBox1.Text = command & euch & wapda & dagg & mtype & pls
 
     End Sub
 

@@ -1,5 +1,5 @@
 Public Class Form13
-    Dim aed As String
+    Dim command As String
     Dim euch As String
     Dim wapda As String
     Dim dagg As String
@@ -30,7 +30,7 @@ Public Class Form13
     End Sub
 
     Private Sub Form13_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        aed = "/MAKEITEM ITEM_"
+        command = "/MAKEITEM ITEM_"
     End Sub
 
     ''' <summary>
@@ -130,13 +130,13 @@ Public Class Form13
         TextBox2.Text = ""
         ' Any part not yet set is Nothing, which & treats as empty, so the line still builds but
         ' comes out shorter. Example: "/MAKEITEM ITEM_EU_M_LIGHT_11_HA_SET_A 5".
-        TextBox2.Text = aed & euch & wapda & dagg & mtype(1, 1) & pls & vbNewLine
-        TextBox2.Text = TextBox2.Text & aed & euch & wapda & dagg & mtype(1, 2) & pls & vbNewLine
-        TextBox2.Text = TextBox2.Text & aed & euch & wapda & dagg & mtype(1, 3) & pls & vbNewLine
-        TextBox2.Text = TextBox2.Text & aed & euch & wapda & dagg & mtype(1, 4) & pls & vbNewLine
-        TextBox2.Text = TextBox2.Text & aed & euch & wapda & dagg & mtype(1, 5) & pls & vbNewLine
+        TextBox2.Text = command & euch & wapda & dagg & mtype(1, 1) & pls & vbNewLine
+        TextBox2.Text = TextBox2.Text & command & euch & wapda & dagg & mtype(1, 2) & pls & vbNewLine
+        TextBox2.Text = TextBox2.Text & command & euch & wapda & dagg & mtype(1, 3) & pls & vbNewLine
+        TextBox2.Text = TextBox2.Text & command & euch & wapda & dagg & mtype(1, 4) & pls & vbNewLine
+        TextBox2.Text = TextBox2.Text & command & euch & wapda & dagg & mtype(1, 5) & pls & vbNewLine
         ' The sixth line has no line break after it.
-        TextBox2.Text = TextBox2.Text & aed & euch & wapda & dagg & mtype(1, 6) & pls
+        TextBox2.Text = TextBox2.Text & command & euch & wapda & dagg & mtype(1, 6) & pls
     End Sub
 
     Private Sub ListBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox4.SelectedIndexChanged

@@ -1,5 +1,5 @@
 Public Class Form15
-    Dim aed As String
+    Dim command As String
     Dim euch As String
     Dim wapda As String
     Dim dagg As String
@@ -12,7 +12,7 @@ Public Class Form15
     End Sub
 
     Private Sub Form15_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        aed = "/MAKEITEM ITEM_"
+        command = "/MAKEITEM ITEM_"
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -90,7 +90,7 @@ Public Class Form15
         TextBox1.Text = ""
         ' VB treats unset String fields as empty here, so missing picks are simply left out.
         ' Example: "/MAKEITEM ITEM_EU_RING_11_SET_A_RARE 5".
-        TextBox1.Text = aed + euch + wapda + dagg + mtype + pls
+        TextBox1.Text = command + euch + wapda + dagg + mtype + pls
     End Sub
 
     Private Sub ListBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox3.SelectedIndexChanged

@@ -1,5 +1,5 @@
 Public Class Form2
-    Dim aed As String
+    Dim command As String
     Dim euch As String
     Dim wapda As String
     Dim dagg As String
@@ -30,7 +30,7 @@ Public Class Form2
 
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' This prefix starts every generated line.
-        aed = "/MAKEITEM ITEM_"
+        command = "/MAKEITEM ITEM_"
 
     End Sub
 
@@ -191,17 +191,17 @@ Public Class Form2
 
         ' Example output line: "/MAKEITEM ITEM_EU_M_LIGHT_03_HA_A_RARE 7". A field with no
         ' selection yet is Nothing and adds nothing to the line.
-        TextBox2.Text = aed & euch & wapda & dagg & mtype(1, 1) & pls & vbNewLine
+        TextBox2.Text = command & euch & wapda & dagg & mtype(1, 1) & pls & vbNewLine
 
-        TextBox2.Text = TextBox2.Text & aed & euch & wapda & dagg & mtype(1, 2) & pls & vbNewLine
+        TextBox2.Text = TextBox2.Text & command & euch & wapda & dagg & mtype(1, 2) & pls & vbNewLine
 
-        TextBox2.Text = TextBox2.Text & aed & euch & wapda & dagg & mtype(1, 3) & pls & vbNewLine
+        TextBox2.Text = TextBox2.Text & command & euch & wapda & dagg & mtype(1, 3) & pls & vbNewLine
 
-        TextBox2.Text = TextBox2.Text & aed & euch & wapda & dagg & mtype(1, 4) & pls & vbNewLine
+        TextBox2.Text = TextBox2.Text & command & euch & wapda & dagg & mtype(1, 4) & pls & vbNewLine
 
-        TextBox2.Text = TextBox2.Text & aed & euch & wapda & dagg & mtype(1, 5) & pls & vbNewLine
+        TextBox2.Text = TextBox2.Text & command & euch & wapda & dagg & mtype(1, 5) & pls & vbNewLine
 
-        TextBox2.Text = TextBox2.Text & aed & euch & wapda & dagg & mtype(1, 6) & pls
+        TextBox2.Text = TextBox2.Text & command & euch & wapda & dagg & mtype(1, 6) & pls
 
     End Sub
 

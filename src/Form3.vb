@@ -1,6 +1,6 @@
 Public Class Form3
 
-    Dim aed As String
+    Dim command As String
     Dim euch As String
     Dim wapda As String
     Dim dagg As String
@@ -18,7 +18,7 @@ Public Class Form3
     End Sub
 
     Private Sub Form3_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        aed = "/MAKEITEM ITEM_"
+        command = "/MAKEITEM ITEM_"
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -173,7 +173,7 @@ Public Class Form3
         TextBox1.Text = ""
         ' Fields not yet set are Nothing and join as empty text. Example: Euro, OneHanded,
         ' Degree1, Seal Of Star and +3 give "/MAKEITEM ITEM_EU_SWORD_01_A_RARE 3".
-        TextBox1.Text = aed & euch & wapda & dagg & mtype & pls
+        TextBox1.Text = command & euch & wapda & dagg & mtype & pls
     End Sub
 
     Private Sub ListBox3_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ListBox3.SelectedIndexChanged

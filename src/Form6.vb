@@ -2,7 +2,7 @@ Public Class Form6
     ''' <summary>
     ''' Command fragments, each set only by its selection handler and joined in Button4_Click.
     ''' </summary>
-    Dim aed, euch, wapda, dagg, mtype, pls As String
+    Dim command, euch, wapda, dagg, mtype, pls As String
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ListBox3.Show()
@@ -23,7 +23,7 @@ Public Class Form6
     End Sub
 
     Private Sub Form6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        aed = "/MAKEITEM ITEM_"
+        command = "/MAKEITEM ITEM_"
 
     End Sub
 
@@ -141,7 +141,7 @@ Public Class Form6
         ' Joins the fragments in a fixed order. Example: Euro, Eu Earring, Degree3, Seal Of Moon
         ' and +5 give "/MAKEITEM ITEM_EU_EARRING_03_B_RARE 5". A fragment never selected is
         ' Nothing and adds nothing.
-        TextBox2.Text = aed & euch & wapda & dagg & mtype & pls & vbNewLine
+        TextBox2.Text = command & euch & wapda & dagg & mtype & pls & vbNewLine
     End Sub
 
 
