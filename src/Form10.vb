@@ -1,6 +1,6 @@
 Public Class Form10
 
-    Dim command, euch, wapda, dagg, mtype, pls As String
+    Dim command, euch, item, dagg, mtype, pls As String
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Form1.Show()
@@ -40,7 +40,7 @@ Public Class Form10
         ' This handler also runs when the button is unchecked because China was picked. Checked =
         ' True in the designer sets "EU_" at startup. The weapon in use is the one the shown list
         ' shows, or none.
-        wapda = Nothing
+        item = Nothing
         If (RadioButton1.Checked = True) Then
             ListBox4.Show()
             ListBox3.Hide()
@@ -59,25 +59,25 @@ Public Class Form10
         ' A cleared selection gives index -1, which matches no case and keeps the old value.
         Select Case ListBox4.SelectedIndex + 1
             Case 1
-                wapda = "SWORD_"
+                item = "SWORD_"
             Case 2
-                wapda = "TSWORD_"
+                item = "TSWORD_"
             Case 3
-                wapda = "CROSSBOW_"
+                item = "CROSSBOW_"
             Case 4
-                wapda = "DAGGER_"
+                item = "DAGGER_"
             Case 5
-                wapda = "TSTAFF_"
+                item = "TSTAFF_"
             Case 6
-                wapda = "HARP_"
+                item = "HARP_"
             Case 7
-                wapda = "STAFF_"
+                item = "STAFF_"
             Case 8
-                wapda = "DARKSTAFF_"
+                item = "DARKSTAFF_"
             Case 9
-                wapda = "SHIELD_"
+                item = "SHIELD_"
             Case 10
-                wapda = "AXE_"
+                item = "AXE_"
         End Select
     End Sub
 
@@ -120,7 +120,7 @@ Public Class Form10
         ' Fields never picked are still Nothing, and & treats Nothing as an empty string, so that
         ' part of the command is simply missing. Example: Euro, Dagger, Type A, Seal Of Nova, +5
         ' gives "/MAKEITEM ITEM_EU_DAGGER_11_SET_A_RARE 5".
-        TextBox1.Text = command & euch & wapda & dagg & mtype & pls
+        TextBox1.Text = command & euch & item & dagg & mtype & pls
 
     End Sub
 
@@ -128,17 +128,17 @@ Public Class Form10
     Private Sub ListBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox3.SelectedIndexChanged
         Select Case ListBox3.SelectedIndex + 1
             Case 1
-                wapda = "SPEAR_"
+                item = "SPEAR_"
             Case 2
-                wapda = "BOW_"
+                item = "BOW_"
             Case 3
-                wapda = "TBLADE_"
+                item = "TBLADE_"
             Case 4
-                wapda = "SWORD_"
+                item = "SWORD_"
             Case 5
-                wapda = "BLADE_"
+                item = "BLADE_"
             Case 6
-                wapda = "SHIELD_"
+                item = "SHIELD_"
         End Select
     End Sub
 

@@ -1,7 +1,7 @@
 Public Class Form13
     Dim command As String
     Dim euch As String
-    Dim wapda As String
+    Dim item As String
     Dim dagg As String
     ''' <summary>
     ''' The bounds are upper indexes, so this array is 2 by 7. Only row 1, columns 1 to 6, is used,
@@ -34,7 +34,7 @@ Public Class Form13
     End Sub
 
     ''' <summary>
-    ''' ListBox3 and ListBox4 sit in the same spot and give the same six wapda codes; only euch
+    ''' ListBox3 and ListBox4 sit in the same spot and give the same six item codes; only euch
     ''' differs by region.
     ''' </summary>
     Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
@@ -43,7 +43,7 @@ Public Class Form13
         ListBox3.Hide()
         euch = "CH_"
         ' The armor in use is the one the shown list shows, or none.
-        wapda = Nothing
+        item = Nothing
         ListBox4_SelectedIndexChanged(ListBox4, e)
     End Sub
 
@@ -53,24 +53,24 @@ Public Class Form13
         ListBox4.Hide()
         euch = "EU_"
         ' The armor in use is the one the shown list shows, or none.
-        wapda = Nothing
+        item = Nothing
         ListBox3_SelectedIndexChanged(ListBox3, e)
     End Sub
 
     Private Sub ListBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox3.SelectedIndexChanged
         Select Case ListBox3.SelectedIndex + 1
             Case 1
-                wapda = "M_CLOTHES_"
+                item = "M_CLOTHES_"
             Case 2
-                wapda = "M_LIGHT_"
+                item = "M_LIGHT_"
             Case 3
-                wapda = "M_HEAVY_"
+                item = "M_HEAVY_"
             Case 4
-                wapda = "W_CLOTHES_"
+                item = "W_CLOTHES_"
             Case 5
-                wapda = "W_LIGHT_"
+                item = "W_LIGHT_"
             Case 6
-                wapda = "W_HEAVY_"
+                item = "W_HEAVY_"
 
         End Select
     End Sub
@@ -130,29 +130,29 @@ Public Class Form13
         TextBox2.Text = ""
         ' Any part not yet set is Nothing, which & treats as empty, so the line still builds but
         ' comes out shorter. Example: "/MAKEITEM ITEM_EU_M_LIGHT_11_HA_SET_A 5".
-        TextBox2.Text = command & euch & wapda & dagg & mtype(1, 1) & pls & vbNewLine
-        TextBox2.Text = TextBox2.Text & command & euch & wapda & dagg & mtype(1, 2) & pls & vbNewLine
-        TextBox2.Text = TextBox2.Text & command & euch & wapda & dagg & mtype(1, 3) & pls & vbNewLine
-        TextBox2.Text = TextBox2.Text & command & euch & wapda & dagg & mtype(1, 4) & pls & vbNewLine
-        TextBox2.Text = TextBox2.Text & command & euch & wapda & dagg & mtype(1, 5) & pls & vbNewLine
+        TextBox2.Text = command & euch & item & dagg & mtype(1, 1) & pls & vbNewLine
+        TextBox2.Text = TextBox2.Text & command & euch & item & dagg & mtype(1, 2) & pls & vbNewLine
+        TextBox2.Text = TextBox2.Text & command & euch & item & dagg & mtype(1, 3) & pls & vbNewLine
+        TextBox2.Text = TextBox2.Text & command & euch & item & dagg & mtype(1, 4) & pls & vbNewLine
+        TextBox2.Text = TextBox2.Text & command & euch & item & dagg & mtype(1, 5) & pls & vbNewLine
         ' The sixth line has no line break after it.
-        TextBox2.Text = TextBox2.Text & command & euch & wapda & dagg & mtype(1, 6) & pls
+        TextBox2.Text = TextBox2.Text & command & euch & item & dagg & mtype(1, 6) & pls
     End Sub
 
     Private Sub ListBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox4.SelectedIndexChanged
         Select Case ListBox4.SelectedIndex + 1
             Case 1
-                wapda = "M_CLOTHES_"
+                item = "M_CLOTHES_"
             Case 2
-                wapda = "M_LIGHT_"
+                item = "M_LIGHT_"
             Case 3
-                wapda = "M_HEAVY_"
+                item = "M_HEAVY_"
             Case 4
-                wapda = "W_CLOTHES_"
+                item = "W_CLOTHES_"
             Case 5
-                wapda = "W_LIGHT_"
+                item = "W_LIGHT_"
             Case 6
-                wapda = "W_HEAVY_"
+                item = "W_HEAVY_"
         End Select
     End Sub
 

@@ -1,7 +1,7 @@
 Public Class Form15
     Dim command As String
     Dim euch As String
-    Dim wapda As String
+    Dim item As String
     Dim dagg As String
     Dim mtype As String
     Dim pls As String
@@ -28,7 +28,7 @@ Public Class Form15
     Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
 
         ' The ring, earring or necklace in use is the one the shown list shows, or none.
-        wapda = Nothing
+        item = Nothing
         If RadioButton1.Checked Then
             ListBox4.Show()
             ListBox3.Hide()
@@ -46,14 +46,14 @@ Public Class Form15
     End Sub
 
     Private Sub ListBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox4.SelectedIndexChanged
-        ' With no selection, SelectedIndex is -1, no case matches and wapda keeps its old value.
+        ' With no selection, SelectedIndex is -1, no case matches and item keeps its old value.
         Select Case ListBox4.SelectedIndex + 1
             Case 1
-                wapda = "RING_"
+                item = "RING_"
             Case 2
-                wapda = "EARRING_"
+                item = "EARRING_"
             Case 3
-                wapda = "NECKLACE_"
+                item = "NECKLACE_"
         End Select
 
     End Sub
@@ -90,17 +90,17 @@ Public Class Form15
         TextBox1.Text = ""
         ' VB treats unset String fields as empty here, so missing picks are simply left out.
         ' Example: "/MAKEITEM ITEM_EU_RING_11_SET_A_RARE 5".
-        TextBox1.Text = command + euch + wapda + dagg + mtype + pls
+        TextBox1.Text = command + euch + item + dagg + mtype + pls
     End Sub
 
     Private Sub ListBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox3.SelectedIndexChanged
         Select Case ListBox3.SelectedIndex + 1
             Case 1
-                wapda = "RING_"
+                item = "RING_"
             Case 2
-                wapda = "EARRING_"
+                item = "EARRING_"
             Case 3
-                wapda = "NECKLACE_"
+                item = "NECKLACE_"
         End Select
 
     End Sub

@@ -1,7 +1,7 @@
 Public Class Form2
     Dim command As String
     Dim euch As String
-    Dim wapda As String
+    Dim item As String
     Dim dagg As String
     ''' <summary>
     ''' Only row 1, slots 1 to 6 are used. They hold the six piece codes in the order Button4 prints
@@ -39,7 +39,7 @@ Public Class Form2
         ListBox3.Hide()
         euch = "CH_"
         ' The armor in use is the one the shown list shows, or none.
-        wapda = Nothing
+        item = Nothing
         ListBox4_SelectedIndexChanged(ListBox4, e)
     End Sub
 
@@ -52,7 +52,7 @@ Public Class Form2
         ListBox4.Hide()
         euch = "EU_"
         ' The armor in use is the one the shown list shows, or none.
-        wapda = Nothing
+        item = Nothing
         ListBox3_SelectedIndexChanged(ListBox3, e)
     End Sub
 
@@ -64,17 +64,17 @@ Public Class Form2
 
         Select Case ListBox3.SelectedIndex + 1
             Case 1
-                wapda = "M_CLOTHES_"
+                item = "M_CLOTHES_"
             Case 2
-                wapda = "M_LIGHT_"
+                item = "M_LIGHT_"
             Case 3
-                wapda = "M_HEAVY_"
+                item = "M_HEAVY_"
             Case 4
-                wapda = "W_CLOTHES_"
+                item = "W_CLOTHES_"
             Case 5
-                wapda = "W_LIGHT_"
+                item = "W_LIGHT_"
             Case 6
-                wapda = "W_HEAVY_"
+                item = "W_HEAVY_"
         End Select
     End Sub
 
@@ -191,34 +191,34 @@ Public Class Form2
 
         ' Example output line: "/MAKEITEM ITEM_EU_M_LIGHT_03_HA_A_RARE 7". A field with no
         ' selection yet is Nothing and adds nothing to the line.
-        TextBox2.Text = command & euch & wapda & dagg & mtype(1, 1) & pls & vbNewLine
+        TextBox2.Text = command & euch & item & dagg & mtype(1, 1) & pls & vbNewLine
 
-        TextBox2.Text = TextBox2.Text & command & euch & wapda & dagg & mtype(1, 2) & pls & vbNewLine
+        TextBox2.Text = TextBox2.Text & command & euch & item & dagg & mtype(1, 2) & pls & vbNewLine
 
-        TextBox2.Text = TextBox2.Text & command & euch & wapda & dagg & mtype(1, 3) & pls & vbNewLine
+        TextBox2.Text = TextBox2.Text & command & euch & item & dagg & mtype(1, 3) & pls & vbNewLine
 
-        TextBox2.Text = TextBox2.Text & command & euch & wapda & dagg & mtype(1, 4) & pls & vbNewLine
+        TextBox2.Text = TextBox2.Text & command & euch & item & dagg & mtype(1, 4) & pls & vbNewLine
 
-        TextBox2.Text = TextBox2.Text & command & euch & wapda & dagg & mtype(1, 5) & pls & vbNewLine
+        TextBox2.Text = TextBox2.Text & command & euch & item & dagg & mtype(1, 5) & pls & vbNewLine
 
-        TextBox2.Text = TextBox2.Text & command & euch & wapda & dagg & mtype(1, 6) & pls
+        TextBox2.Text = TextBox2.Text & command & euch & item & dagg & mtype(1, 6) & pls
 
     End Sub
 
     Private Sub ListBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox4.SelectedIndexChanged
         Select Case ListBox4.SelectedIndex + 1
             Case 1
-                wapda = "M_CLOTHES_"
+                item = "M_CLOTHES_"
             Case 2
-                wapda = "M_LIGHT_"
+                item = "M_LIGHT_"
             Case 3
-                wapda = "M_HEAVY_"
+                item = "M_HEAVY_"
             Case 4
-                wapda = "W_CLOTHES_"
+                item = "W_CLOTHES_"
             Case 5
-                wapda = "W_LIGHT_"
+                item = "W_LIGHT_"
             Case 6
-                wapda = "W_HEAVY_"
+                item = "W_HEAVY_"
         End Select
     End Sub
 

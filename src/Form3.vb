@@ -2,7 +2,7 @@ Public Class Form3
 
     Dim command As String
     Dim euch As String
-    Dim wapda As String
+    Dim item As String
     Dim dagg As String
     Dim mtype As String
     Dim pls As String
@@ -38,7 +38,7 @@ Public Class Form3
     ''' </summary>
     Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
         ' The weapon in use is the one the shown list shows, or none.
-        wapda = Nothing
+        item = Nothing
         If RadioButton1.Checked = True Then
             ListBox4.Show()
             ListBox3.Hide()
@@ -59,30 +59,30 @@ Public Class Form3
 
     Private Sub ListBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox4.SelectedIndexChanged
         ' Cases follow the item order set in the designer, so reordering items changes the emitted
-        ' code. With no selection the index is -1, the case value 0 matches nothing, and wapda
+        ' code. With no selection the index is -1, the case value 0 matches nothing, and item
         ' keeps its last value.
         Select Case ListBox4.SelectedIndex + 1
 
             Case 1
-                wapda = "SWORD_"
+                item = "SWORD_"
             Case 2
-                wapda = "TSWORD_"
+                item = "TSWORD_"
             Case 3
-                wapda = "CROSSBOW_"
+                item = "CROSSBOW_"
             Case 4
-                wapda = "DAGGER_"
+                item = "DAGGER_"
             Case 5
-                wapda = "TSTAFF_"
+                item = "TSTAFF_"
             Case 6
-                wapda = "HARP_"
+                item = "HARP_"
             Case 7
-                wapda = "STAFF_"
+                item = "STAFF_"
             Case 8
-                wapda = "DARKSTAFF_"
+                item = "DARKSTAFF_"
             Case 9
-                wapda = "SHIELD_"
+                item = "SHIELD_"
             Case 10
-                wapda = "AXE_"
+                item = "AXE_"
 
         End Select
     End Sub
@@ -173,24 +173,24 @@ Public Class Form3
         TextBox1.Text = ""
         ' Fields not yet set are Nothing and join as empty text. Example: Euro, OneHanded,
         ' Degree1, Seal Of Star and +3 give "/MAKEITEM ITEM_EU_SWORD_01_A_RARE 3".
-        TextBox1.Text = command & euch & wapda & dagg & mtype & pls
+        TextBox1.Text = command & euch & item & dagg & mtype & pls
     End Sub
 
     Private Sub ListBox3_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ListBox3.SelectedIndexChanged
         Select Case ListBox3.SelectedIndex + 1
 
             Case 1
-                wapda = "SPEAR_"
+                item = "SPEAR_"
             Case 2
-                wapda = "BOW_"
+                item = "BOW_"
             Case 3
-                wapda = "TBLADE_"
+                item = "TBLADE_"
             Case 4
-                wapda = "SWORD_"
+                item = "SWORD_"
             Case 5
-                wapda = "BLADE_"
+                item = "BLADE_"
             Case 6
-                wapda = "SHIELD_"
+                item = "SHIELD_"
 
         End Select
     End Sub

@@ -2,7 +2,7 @@ Public Class Form6
     ''' <summary>
     ''' Command fragments, each set only by its selection handler and joined in Button4_Click.
     ''' </summary>
-    Dim command, euch, wapda, dagg, mtype, pls As String
+    Dim command, euch, item, dagg, mtype, pls As String
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ListBox3.Show()
@@ -32,7 +32,7 @@ Public Class Form6
         ListBox3.Hide()
         euch = "CH_"
         ' The item in use is the one the shown list shows, or none.
-        wapda = Nothing
+        item = Nothing
         ListBox4_SelectedIndexChanged(ListBox4, e)
     End Sub
 
@@ -41,20 +41,20 @@ Public Class Form6
         ListBox4.Hide()
         euch = "EU_"
         ' The item in use is the one the shown list shows, or none.
-        wapda = Nothing
+        item = Nothing
         ListBox3_SelectedIndexChanged(ListBox3, e)
     End Sub
 
     Private Sub ListBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox3.SelectedIndexChanged
-        ' With no selection the index is -1, giving 0, which matches no case and leaves wapda
+        ' With no selection the index is -1, giving 0, which matches no case and leaves item
         ' unchanged.
         Select Case ListBox3.SelectedIndex + 1
             Case 1
-                wapda = "RING_"
+                item = "RING_"
             Case 2
-                wapda = "EARRING_"
+                item = "EARRING_"
             Case 3
-                wapda = "NECKLACE_"
+                item = "NECKLACE_"
         End Select
     End Sub
 
@@ -141,7 +141,7 @@ Public Class Form6
         ' Joins the fragments in a fixed order. Example: Euro, Eu Earring, Degree3, Seal Of Moon
         ' and +5 give "/MAKEITEM ITEM_EU_EARRING_03_B_RARE 5". A fragment never selected is
         ' Nothing and adds nothing.
-        TextBox2.Text = command & euch & wapda & dagg & mtype & pls & vbNewLine
+        TextBox2.Text = command & euch & item & dagg & mtype & pls & vbNewLine
     End Sub
 
 
@@ -151,11 +151,11 @@ Public Class Form6
     Private Sub ListBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox4.SelectedIndexChanged
         Select Case ListBox4.SelectedIndex + 1
             Case 1
-                wapda = "RING_"
+                item = "RING_"
             Case 2
-                wapda = "EARRING_"
+                item = "EARRING_"
             Case 3
-                wapda = "NECKLACE_"
+                item = "NECKLACE_"
         End Select
     End Sub
 
