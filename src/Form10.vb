@@ -1,6 +1,6 @@
 Public Class Form10
 
-    Dim command, euch, item, dagg, mtype, pls As String
+    Dim command, euch, item, degree, mtype, pls As String
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Form1.Show()
@@ -84,11 +84,11 @@ Public Class Form10
     Private Sub ListBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox2.SelectedIndexChanged
         Select Case ListBox2.SelectedIndex + 1
             Case 1
-                dagg = "11_SET_A"
+                degree = "11_SET_A"
                 ListBox7.Hide()
                 ListBox6.Show()
             Case 2
-                dagg = "11_SET_B"
+                degree = "11_SET_B"
                 ListBox6.Hide()
                 ListBox7.Show()
         End Select
@@ -120,7 +120,7 @@ Public Class Form10
         ' Fields never picked are still Nothing, and & treats Nothing as an empty string, so that
         ' part of the command is simply missing. Example: Euro, Dagger, Type A, Seal Of Nova, +5
         ' gives "/MAKEITEM ITEM_EU_DAGGER_11_SET_A_RARE 5".
-        TextBox1.Text = command & euch & item & dagg & mtype & pls
+        TextBox1.Text = command & euch & item & degree & mtype & pls
 
     End Sub
 

@@ -2,7 +2,7 @@ Public Class Form13
     Dim command As String
     Dim euch As String
     Dim item As String
-    Dim dagg As String
+    Dim degree As String
     ''' <summary>
     ''' The bounds are upper indexes, so this array is 2 by 7. Only row 1, columns 1 to 6, is used,
     ''' one column per armor piece.
@@ -80,11 +80,11 @@ Public Class Form13
         ' B) is shown, and both sit in the same spot.
         Select Case ListBox2.SelectedIndex + 1
             Case 1
-                dagg = "11_"
+                degree = "11_"
                 ListBox7.Hide()
                 ListBox6.Show()
             Case 2
-                dagg = "11_"
+                degree = "11_"
                 ListBox6.Hide()
                 ListBox7.Show()
         End Select
@@ -130,13 +130,13 @@ Public Class Form13
         TextBox2.Text = ""
         ' Any part not yet set is Nothing, which & treats as empty, so the line still builds but
         ' comes out shorter. Example: "/MAKEITEM ITEM_EU_M_LIGHT_11_HA_SET_A 5".
-        TextBox2.Text = command & euch & item & dagg & mtype(1, 1) & pls & vbNewLine
-        TextBox2.Text = TextBox2.Text & command & euch & item & dagg & mtype(1, 2) & pls & vbNewLine
-        TextBox2.Text = TextBox2.Text & command & euch & item & dagg & mtype(1, 3) & pls & vbNewLine
-        TextBox2.Text = TextBox2.Text & command & euch & item & dagg & mtype(1, 4) & pls & vbNewLine
-        TextBox2.Text = TextBox2.Text & command & euch & item & dagg & mtype(1, 5) & pls & vbNewLine
+        TextBox2.Text = command & euch & item & degree & mtype(1, 1) & pls & vbNewLine
+        TextBox2.Text = TextBox2.Text & command & euch & item & degree & mtype(1, 2) & pls & vbNewLine
+        TextBox2.Text = TextBox2.Text & command & euch & item & degree & mtype(1, 3) & pls & vbNewLine
+        TextBox2.Text = TextBox2.Text & command & euch & item & degree & mtype(1, 4) & pls & vbNewLine
+        TextBox2.Text = TextBox2.Text & command & euch & item & degree & mtype(1, 5) & pls & vbNewLine
         ' The sixth line has no line break after it.
-        TextBox2.Text = TextBox2.Text & command & euch & item & dagg & mtype(1, 6) & pls
+        TextBox2.Text = TextBox2.Text & command & euch & item & degree & mtype(1, 6) & pls
     End Sub
 
     Private Sub ListBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox4.SelectedIndexChanged

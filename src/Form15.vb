@@ -2,7 +2,7 @@ Public Class Form15
     Dim command As String
     Dim euch As String
     Dim item As String
-    Dim dagg As String
+    Dim degree As String
     Dim mtype As String
     Dim pls As String
 
@@ -62,11 +62,11 @@ Public Class Form15
         ' ListBox6 and ListBox7 share one spot and both set mtype.
         Select Case ListBox2.SelectedIndex + 1
             Case 1
-                dagg = "11_SET_A"
+                degree = "11_SET_A"
                 ListBox7.Hide()
                 ListBox6.Show()
             Case 2
-                dagg = "11_SET_B"
+                degree = "11_SET_B"
                 ListBox6.Hide()
                 ListBox7.Show()
         End Select
@@ -90,7 +90,7 @@ Public Class Form15
         TextBox1.Text = ""
         ' VB treats unset String fields as empty here, so missing picks are simply left out.
         ' Example: "/MAKEITEM ITEM_EU_RING_11_SET_A_RARE 5".
-        TextBox1.Text = command + euch + item + dagg + mtype + pls
+        TextBox1.Text = command + euch + item + degree + mtype + pls
     End Sub
 
     Private Sub ListBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox3.SelectedIndexChanged

@@ -2,7 +2,7 @@ Public Class Form2
     Dim command As String
     Dim euch As String
     Dim item As String
-    Dim dagg As String
+    Dim degree As String
     ''' <summary>
     ''' Only row 1, slots 1 to 6 are used. They hold the six piece codes in the order Button4 prints
     ''' them.
@@ -83,48 +83,48 @@ Public Class Form2
         ' Degrees are zero-padded to two digits, as in "03_".
         Select Case ListBox2.SelectedIndex + 1
             Case 1
-                dagg = "01_"
+                degree = "01_"
                 ListBox6.Hide()
                 ListBox5.Show()
             Case 2
-                dagg = "02_"
+                degree = "02_"
                 ListBox6.Hide()
                 ListBox5.Show()
             Case 3
-                dagg = "03_"
+                degree = "03_"
                 ListBox6.Hide()
                 ListBox5.Show()
             Case 4
-                dagg = "04_"
+                degree = "04_"
                 ListBox6.Hide()
                 ListBox5.Show()
             Case 5
-                dagg = "05_"
+                degree = "05_"
                 ListBox6.Hide()
                 ListBox5.Show()
             Case 6
-                dagg = "06_"
+                degree = "06_"
                 ListBox6.Hide()
                 ListBox5.Show()
             Case 7
-                dagg = "07_"
+                degree = "07_"
                 ListBox6.Hide()
                 ListBox5.Show()
             Case 8
-                dagg = "08_"
+                degree = "08_"
                 ListBox6.Hide()
                 ListBox5.Show()
             Case 9
-                dagg = "09_"
+                degree = "09_"
                 ListBox6.Hide()
                 ListBox5.Show()
             Case 10
-                dagg = "10_"
+                degree = "10_"
                 ListBox6.Hide()
                 ListBox5.Show()
             ' Degree 11 swaps the seal list for ListBox6.
             Case 11
-                dagg = "11_"
+                degree = "11_"
                 ListBox5.Hide()
                 ListBox6.Show()
 
@@ -191,17 +191,17 @@ Public Class Form2
 
         ' Example output line: "/MAKEITEM ITEM_EU_M_LIGHT_03_HA_A_RARE 7". A field with no
         ' selection yet is Nothing and adds nothing to the line.
-        TextBox2.Text = command & euch & item & dagg & mtype(1, 1) & pls & vbNewLine
+        TextBox2.Text = command & euch & item & degree & mtype(1, 1) & pls & vbNewLine
 
-        TextBox2.Text = TextBox2.Text & command & euch & item & dagg & mtype(1, 2) & pls & vbNewLine
+        TextBox2.Text = TextBox2.Text & command & euch & item & degree & mtype(1, 2) & pls & vbNewLine
 
-        TextBox2.Text = TextBox2.Text & command & euch & item & dagg & mtype(1, 3) & pls & vbNewLine
+        TextBox2.Text = TextBox2.Text & command & euch & item & degree & mtype(1, 3) & pls & vbNewLine
 
-        TextBox2.Text = TextBox2.Text & command & euch & item & dagg & mtype(1, 4) & pls & vbNewLine
+        TextBox2.Text = TextBox2.Text & command & euch & item & degree & mtype(1, 4) & pls & vbNewLine
 
-        TextBox2.Text = TextBox2.Text & command & euch & item & dagg & mtype(1, 5) & pls & vbNewLine
+        TextBox2.Text = TextBox2.Text & command & euch & item & degree & mtype(1, 5) & pls & vbNewLine
 
-        TextBox2.Text = TextBox2.Text & command & euch & item & dagg & mtype(1, 6) & pls
+        TextBox2.Text = TextBox2.Text & command & euch & item & degree & mtype(1, 6) & pls
 
     End Sub
 

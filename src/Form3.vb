@@ -3,7 +3,7 @@ Public Class Form3
     Dim command As String
     Dim euch As String
     Dim item As String
-    Dim dagg As String
+    Dim degree As String
     Dim mtype As String
     Dim pls As String
 
@@ -92,47 +92,47 @@ Public Class Form3
 
             ' Degree 11 swaps ListBox5 for ListBox6 at the same spot.
             Case 1
-                dagg = "01_"
+                degree = "01_"
                 ListBox6.Hide()
                 ListBox5.Show()
             Case 2
-                dagg = "02_"
+                degree = "02_"
                 ListBox6.Hide()
                 ListBox5.Show()
             Case 3
-                dagg = "03_"
+                degree = "03_"
                 ListBox6.Hide()
                 ListBox5.Show()
             Case 4
-                dagg = "04_"
+                degree = "04_"
                 ListBox6.Hide()
                 ListBox5.Show()
             Case 5
-                dagg = "05_"
+                degree = "05_"
                 ListBox6.Hide()
                 ListBox5.Show()
             Case 6
-                dagg = "06_"
+                degree = "06_"
                 ListBox6.Hide()
                 ListBox5.Show()
             Case 7
-                dagg = "07_"
+                degree = "07_"
                 ListBox6.Hide()
                 ListBox5.Show()
             Case 8
-                dagg = "08_"
+                degree = "08_"
                 ListBox6.Hide()
                 ListBox5.Show()
             Case 9
-                dagg = "09_"
+                degree = "09_"
                 ListBox6.Hide()
                 ListBox5.Show()
             Case 10
-                dagg = "10_"
+                degree = "10_"
                 ListBox6.Hide()
                 ListBox5.Show()
             Case 11
-                dagg = "11_"
+                degree = "11_"
                 ListBox5.Hide()
                 ListBox6.Show()
         End Select
@@ -173,7 +173,7 @@ Public Class Form3
         TextBox1.Text = ""
         ' Fields not yet set are Nothing and join as empty text. Example: Euro, OneHanded,
         ' Degree1, Seal Of Star and +3 give "/MAKEITEM ITEM_EU_SWORD_01_A_RARE 3".
-        TextBox1.Text = command & euch & item & dagg & mtype & pls
+        TextBox1.Text = command & euch & item & degree & mtype & pls
     End Sub
 
     Private Sub ListBox3_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ListBox3.SelectedIndexChanged

@@ -2,7 +2,7 @@ Public Class Form6
     ''' <summary>
     ''' Command fragments, each set only by its selection handler and joined in Button4_Click.
     ''' </summary>
-    Dim command, euch, item, dagg, mtype, pls As String
+    Dim command, euch, item, degree, mtype, pls As String
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ListBox3.Show()
@@ -61,48 +61,48 @@ Public Class Form6
     Private Sub ListBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox2.SelectedIndexChanged
         Select Case ListBox2.SelectedIndex + 1
             Case 1
-                dagg = "01_"
+                degree = "01_"
                 ListBox6.Hide()
                 ListBox5.Show()
             Case 2
-                dagg = "02_"
+                degree = "02_"
                 ListBox6.Hide()
                 ListBox5.Show()
             Case 3
-                dagg = "03_"
+                degree = "03_"
                 ListBox6.Hide()
                 ListBox5.Show()
             Case 4
-                dagg = "04_"
+                degree = "04_"
                 ListBox6.Hide()
                 ListBox5.Show()
             Case 5
-                dagg = "05_"
+                degree = "05_"
                 ListBox6.Hide()
                 ListBox5.Show()
             Case 6
-                dagg = "06_"
+                degree = "06_"
                 ListBox6.Hide()
                 ListBox5.Show()
             Case 7
-                dagg = "07_"
+                degree = "07_"
                 ListBox6.Hide()
                 ListBox5.Show()
             Case 8
-                dagg = "08_"
+                degree = "08_"
                 ListBox6.Hide()
                 ListBox5.Show()
             Case 9
-                dagg = "09_"
+                degree = "09_"
                 ListBox6.Hide()
                 ListBox5.Show()
             Case 10
-                dagg = "10_"
+                degree = "10_"
                 ListBox6.Hide()
                 ListBox5.Show()
             ' Degree 11 swaps in the Nova seal list.
             Case 11
-                dagg = "11_"
+                degree = "11_"
                 ListBox5.Hide()
                 ListBox6.Show()
         End Select
@@ -141,7 +141,7 @@ Public Class Form6
         ' Joins the fragments in a fixed order. Example: Euro, Eu Earring, Degree3, Seal Of Moon
         ' and +5 give "/MAKEITEM ITEM_EU_EARRING_03_B_RARE 5". A fragment never selected is
         ' Nothing and adds nothing.
-        TextBox2.Text = command & euch & item & dagg & mtype & pls & vbNewLine
+        TextBox2.Text = command & euch & item & degree & mtype & pls & vbNewLine
     End Sub
 
 
