@@ -1,6 +1,6 @@
 Public Class Form10
 
-    Dim command, euch, item, degree, mtype, pls As String
+    Dim command, euch, item, degree, seal, pls As String
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Form1.Show()
@@ -93,7 +93,7 @@ Public Class Form10
                 ListBox7.Show()
         End Select
         ' The seal in use is the one the shown seal list shows, or none.
-        mtype = Nothing
+        seal = Nothing
         If ListBox7.Visible Then ListBox7_SelectedIndexChanged(ListBox7, e) Else ListBox6_SelectedIndexChanged(ListBox6, e)
     End Sub
 
@@ -120,7 +120,7 @@ Public Class Form10
         ' Fields never picked are still Nothing, and & treats Nothing as an empty string, so that
         ' part of the command is simply missing. Example: Euro, Dagger, Type A, Seal Of Nova, +5
         ' gives "/MAKEITEM ITEM_EU_DAGGER_11_SET_A_RARE 5".
-        TextBox1.Text = command & euch & item & degree & mtype & pls
+        TextBox1.Text = command & euch & item & degree & seal & pls
 
     End Sub
 
@@ -153,18 +153,18 @@ Public Class Form10
     Private Sub ListBox6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox6.SelectedIndexChanged
         Select Case ListBox6.SelectedIndex + 1
             Case 1
-                mtype = ""
+                seal = ""
             Case 2
-                mtype = "_RARE"
+                seal = "_RARE"
         End Select
     End Sub
 
     Private Sub ListBox7_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox7.SelectedIndexChanged
         Select Case ListBox7.SelectedIndex + 1
             Case 1
-                mtype = ""
+                seal = ""
             Case 2
-                mtype = "_RARE"
+                seal = "_RARE"
         End Select
     End Sub
 End Class

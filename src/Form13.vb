@@ -7,7 +7,7 @@ Public Class Form13
     ''' The bounds are upper indexes, so this array is 2 by 7. Only row 1, columns 1 to 6, is used,
     ''' one column per armor piece.
     ''' </summary>
-    Dim mtype(1, 6) As String
+    Dim seal(1, 6) As String
 
     Dim pls As String
 
@@ -89,27 +89,27 @@ Public Class Form13
                 ListBox7.Show()
         End Select
         ' The seal in use is the one the shown seal list shows, or none.
-        ReDim mtype(1, 6)
+        ReDim seal(1, 6)
         If ListBox7.Visible Then ListBox7_SelectedIndexChanged_1(ListBox7, e) Else ListBox6_SelectedIndexChanged(ListBox6, e)
     End Sub
 
     Private Sub ListBox7_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Select Case ListBox7.SelectedIndex + 1
             Case 1
-                mtype(1, 1) = "HA_SET_B"
-                mtype(1, 2) = "SA_SET_B"
-                mtype(1, 3) = "BA_SET_B"
-                mtype(1, 4) = "LA_SET_B"
-                mtype(1, 5) = "FA_SET_B"
-                mtype(1, 6) = "AA_SET_B"
+                seal(1, 1) = "HA_SET_B"
+                seal(1, 2) = "SA_SET_B"
+                seal(1, 3) = "BA_SET_B"
+                seal(1, 4) = "LA_SET_B"
+                seal(1, 5) = "FA_SET_B"
+                seal(1, 6) = "AA_SET_B"
 
             Case 2
-                mtype(1, 1) = "HA_SET_B_RARE"
-                mtype(1, 2) = "SA_SET_B_RARE"
-                mtype(1, 3) = "BA_SET_B_RARE"
-                mtype(1, 4) = "LA_SET_B_RARE"
-                mtype(1, 5) = "FA_SET_B_RARE"
-                mtype(1, 6) = "AA_SET_B_RARE"
+                seal(1, 1) = "HA_SET_B_RARE"
+                seal(1, 2) = "SA_SET_B_RARE"
+                seal(1, 3) = "BA_SET_B_RARE"
+                seal(1, 4) = "LA_SET_B_RARE"
+                seal(1, 5) = "FA_SET_B_RARE"
+                seal(1, 6) = "AA_SET_B_RARE"
         End Select
     End Sub
 
@@ -130,13 +130,13 @@ Public Class Form13
         TextBox2.Text = ""
         ' Any part not yet set is Nothing, which & treats as empty, so the line still builds but
         ' comes out shorter. Example: "/MAKEITEM ITEM_EU_M_LIGHT_11_HA_SET_A 5".
-        TextBox2.Text = command & euch & item & degree & mtype(1, 1) & pls & vbNewLine
-        TextBox2.Text = TextBox2.Text & command & euch & item & degree & mtype(1, 2) & pls & vbNewLine
-        TextBox2.Text = TextBox2.Text & command & euch & item & degree & mtype(1, 3) & pls & vbNewLine
-        TextBox2.Text = TextBox2.Text & command & euch & item & degree & mtype(1, 4) & pls & vbNewLine
-        TextBox2.Text = TextBox2.Text & command & euch & item & degree & mtype(1, 5) & pls & vbNewLine
+        TextBox2.Text = command & euch & item & degree & seal(1, 1) & pls & vbNewLine
+        TextBox2.Text = TextBox2.Text & command & euch & item & degree & seal(1, 2) & pls & vbNewLine
+        TextBox2.Text = TextBox2.Text & command & euch & item & degree & seal(1, 3) & pls & vbNewLine
+        TextBox2.Text = TextBox2.Text & command & euch & item & degree & seal(1, 4) & pls & vbNewLine
+        TextBox2.Text = TextBox2.Text & command & euch & item & degree & seal(1, 5) & pls & vbNewLine
         ' The sixth line has no line break after it.
-        TextBox2.Text = TextBox2.Text & command & euch & item & degree & mtype(1, 6) & pls
+        TextBox2.Text = TextBox2.Text & command & euch & item & degree & seal(1, 6) & pls
     End Sub
 
     Private Sub ListBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox4.SelectedIndexChanged
@@ -159,40 +159,40 @@ Public Class Form13
     Private Sub ListBox6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox6.SelectedIndexChanged
         Select Case ListBox6.SelectedIndex + 1
             Case 1
-                mtype(1, 1) = "HA_SET_A"
-                mtype(1, 2) = "SA_SET_A"
-                mtype(1, 3) = "BA_SET_A"
-                mtype(1, 4) = "LA_SET_A"
-                mtype(1, 5) = "FA_SET_A"
-                mtype(1, 6) = "AA_SET_A"
+                seal(1, 1) = "HA_SET_A"
+                seal(1, 2) = "SA_SET_A"
+                seal(1, 3) = "BA_SET_A"
+                seal(1, 4) = "LA_SET_A"
+                seal(1, 5) = "FA_SET_A"
+                seal(1, 6) = "AA_SET_A"
 
             Case 2
-                mtype(1, 1) = "HA_SET_A_RARE"
-                mtype(1, 2) = "SA_SET_A_RARE"
-                mtype(1, 3) = "BA_SET_A_RARE"
-                mtype(1, 4) = "LA_SET_A_RARE"
-                mtype(1, 5) = "FA_SET_A_RARE"
-                mtype(1, 6) = "AA_SET_A_RARE"
+                seal(1, 1) = "HA_SET_A_RARE"
+                seal(1, 2) = "SA_SET_A_RARE"
+                seal(1, 3) = "BA_SET_A_RARE"
+                seal(1, 4) = "LA_SET_A_RARE"
+                seal(1, 5) = "FA_SET_A_RARE"
+                seal(1, 6) = "AA_SET_A_RARE"
         End Select
     End Sub
 
     Private Sub ListBox7_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox7.SelectedIndexChanged
         Select Case ListBox7.SelectedIndex + 1
             Case 1
-                mtype(1, 1) = "HA_SET_B"
-                mtype(1, 2) = "SA_SET_B"
-                mtype(1, 3) = "BA_SET_B"
-                mtype(1, 4) = "LA_SET_B"
-                mtype(1, 5) = "FA_SET_B"
-                mtype(1, 6) = "AA_SET_B"
+                seal(1, 1) = "HA_SET_B"
+                seal(1, 2) = "SA_SET_B"
+                seal(1, 3) = "BA_SET_B"
+                seal(1, 4) = "LA_SET_B"
+                seal(1, 5) = "FA_SET_B"
+                seal(1, 6) = "AA_SET_B"
 
             Case 2
-                mtype(1, 1) = "HA_SET_B_RARE"
-                mtype(1, 2) = "SA_SET_B_RARE"
-                mtype(1, 3) = "BA_SET_B_RARE"
-                mtype(1, 4) = "LA_SET_B_RARE"
-                mtype(1, 5) = "FA_SET_B_RARE"
-                mtype(1, 6) = "AA_SET_B_RARE"
+                seal(1, 1) = "HA_SET_B_RARE"
+                seal(1, 2) = "SA_SET_B_RARE"
+                seal(1, 3) = "BA_SET_B_RARE"
+                seal(1, 4) = "LA_SET_B_RARE"
+                seal(1, 5) = "FA_SET_B_RARE"
+                seal(1, 6) = "AA_SET_B_RARE"
         End Select
     End Sub
 End Class

@@ -3,7 +3,7 @@ Public Class Form15
     Dim euch As String
     Dim item As String
     Dim degree As String
-    Dim mtype As String
+    Dim seal As String
     Dim pls As String
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -59,7 +59,7 @@ Public Class Form15
     End Sub
 
     Private Sub ListBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox2.SelectedIndexChanged
-        ' ListBox6 and ListBox7 share one spot and both set mtype.
+        ' ListBox6 and ListBox7 share one spot and both set seal.
         Select Case ListBox2.SelectedIndex + 1
             Case 1
                 degree = "11_SET_A"
@@ -71,7 +71,7 @@ Public Class Form15
                 ListBox7.Show()
         End Select
         ' The seal in use is the one the shown seal list shows, or none.
-        mtype = Nothing
+        seal = Nothing
         If ListBox7.Visible Then ListBox7_SelectedIndexChanged(ListBox7, e) Else ListBox6_SelectedIndexChanged(ListBox6, e)
     End Sub
 
@@ -90,7 +90,7 @@ Public Class Form15
         TextBox1.Text = ""
         ' VB treats unset String fields as empty here, so missing picks are simply left out.
         ' Example: "/MAKEITEM ITEM_EU_RING_11_SET_A_RARE 5".
-        TextBox1.Text = command + euch + item + degree + mtype + pls
+        TextBox1.Text = command + euch + item + degree + seal + pls
     End Sub
 
     Private Sub ListBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox3.SelectedIndexChanged
@@ -119,10 +119,10 @@ Public Class Form15
 
             Case 1
 
-                mtype = ""
+                seal = ""
             Case 2
 
-                mtype = "_RARE"
+                seal = "_RARE"
 
         End Select
     End Sub
@@ -130,9 +130,9 @@ Public Class Form15
     Private Sub ListBox7_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox7.SelectedIndexChanged
         Select Case ListBox7.SelectedIndex + 1
             Case 1
-                mtype = ""
+                seal = ""
             Case 2
-                mtype = "_RARE"
+                seal = "_RARE"
         End Select
     End Sub
 End Class

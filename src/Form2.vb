@@ -7,7 +7,7 @@ Public Class Form2
     ''' Only row 1, slots 1 to 6 are used. They hold the six piece codes in the order Button4 prints
     ''' them.
     ''' </summary>
-    Dim mtype(1, 6) As String
+    Dim seal(1, 6) As String
     Dim pls As String
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -130,7 +130,7 @@ Public Class Form2
 
         End Select
         ' The seal in use is the one the shown seal list shows, or none.
-        ReDim mtype(1, 6)
+        ReDim seal(1, 6)
         If ListBox6.Visible Then ListBox6_SelectedIndexChanged(ListBox6, e) Else ListBox5_SelectedIndexChanged(ListBox5, e)
     End Sub
 
@@ -141,33 +141,33 @@ Public Class Form2
 
         Select Case ListBox5.SelectedIndex + 1
             Case 1
-                mtype(1, 1) = "HA_A"
-                mtype(1, 2) = "SA_A"
-                mtype(1, 3) = "BA_A"
-                mtype(1, 4) = "LA_A"
-                mtype(1, 5) = "FA_A"
-                mtype(1, 6) = "AA_A"
+                seal(1, 1) = "HA_A"
+                seal(1, 2) = "SA_A"
+                seal(1, 3) = "BA_A"
+                seal(1, 4) = "LA_A"
+                seal(1, 5) = "FA_A"
+                seal(1, 6) = "AA_A"
             Case 2
-                mtype(1, 1) = "HA_A_RARE"
-                mtype(1, 2) = "SA_A_RARE"
-                mtype(1, 3) = "BA_A_RARE"
-                mtype(1, 4) = "LA_A_RARE"
-                mtype(1, 5) = "FA_A_RARE"
-                mtype(1, 6) = "AA_A_RARE"
+                seal(1, 1) = "HA_A_RARE"
+                seal(1, 2) = "SA_A_RARE"
+                seal(1, 3) = "BA_A_RARE"
+                seal(1, 4) = "LA_A_RARE"
+                seal(1, 5) = "FA_A_RARE"
+                seal(1, 6) = "AA_A_RARE"
             Case 3
-                mtype(1, 1) = "HA_B_RARE"
-                mtype(1, 2) = "SA_B_RARE"
-                mtype(1, 3) = "BA_B_RARE"
-                mtype(1, 4) = "LA_B_RARE"
-                mtype(1, 5) = "FA_B_RARE"
-                mtype(1, 6) = "AA_B_RARE"
+                seal(1, 1) = "HA_B_RARE"
+                seal(1, 2) = "SA_B_RARE"
+                seal(1, 3) = "BA_B_RARE"
+                seal(1, 4) = "LA_B_RARE"
+                seal(1, 5) = "FA_B_RARE"
+                seal(1, 6) = "AA_B_RARE"
             Case 4
-                mtype(1, 1) = "HA_C_RARE"
-                mtype(1, 2) = "SA_C_RARE"
-                mtype(1, 3) = "BA_C_RARE"
-                mtype(1, 4) = "LA_C_RARE"
-                mtype(1, 5) = "FA_C_RARE"
-                mtype(1, 6) = "AA_C_RARE"
+                seal(1, 1) = "HA_C_RARE"
+                seal(1, 2) = "SA_C_RARE"
+                seal(1, 3) = "BA_C_RARE"
+                seal(1, 4) = "LA_C_RARE"
+                seal(1, 5) = "FA_C_RARE"
+                seal(1, 6) = "AA_C_RARE"
         End Select
 
     End Sub
@@ -191,17 +191,17 @@ Public Class Form2
 
         ' Example output line: "/MAKEITEM ITEM_EU_M_LIGHT_03_HA_A_RARE 7". A field with no
         ' selection yet is Nothing and adds nothing to the line.
-        TextBox2.Text = command & euch & item & degree & mtype(1, 1) & pls & vbNewLine
+        TextBox2.Text = command & euch & item & degree & seal(1, 1) & pls & vbNewLine
 
-        TextBox2.Text = TextBox2.Text & command & euch & item & degree & mtype(1, 2) & pls & vbNewLine
+        TextBox2.Text = TextBox2.Text & command & euch & item & degree & seal(1, 2) & pls & vbNewLine
 
-        TextBox2.Text = TextBox2.Text & command & euch & item & degree & mtype(1, 3) & pls & vbNewLine
+        TextBox2.Text = TextBox2.Text & command & euch & item & degree & seal(1, 3) & pls & vbNewLine
 
-        TextBox2.Text = TextBox2.Text & command & euch & item & degree & mtype(1, 4) & pls & vbNewLine
+        TextBox2.Text = TextBox2.Text & command & euch & item & degree & seal(1, 4) & pls & vbNewLine
 
-        TextBox2.Text = TextBox2.Text & command & euch & item & degree & mtype(1, 5) & pls & vbNewLine
+        TextBox2.Text = TextBox2.Text & command & euch & item & degree & seal(1, 5) & pls & vbNewLine
 
-        TextBox2.Text = TextBox2.Text & command & euch & item & degree & mtype(1, 6) & pls
+        TextBox2.Text = TextBox2.Text & command & euch & item & degree & seal(1, 6) & pls
 
     End Sub
 
@@ -230,19 +230,19 @@ Public Class Form2
 
         Select Case ListBox6.SelectedIndex + 1
             Case 1
-                mtype(1, 1) = "HA_A"
-                mtype(1, 2) = "SA_A"
-                mtype(1, 3) = "BA_A"
-                mtype(1, 4) = "LA_A"
-                mtype(1, 5) = "FA_A"
-                mtype(1, 6) = "AA_A"
+                seal(1, 1) = "HA_A"
+                seal(1, 2) = "SA_A"
+                seal(1, 3) = "BA_A"
+                seal(1, 4) = "LA_A"
+                seal(1, 5) = "FA_A"
+                seal(1, 6) = "AA_A"
             Case 2
-                mtype(1, 1) = "HA_A_RARE"
-                mtype(1, 2) = "SA_A_RARE"
-                mtype(1, 3) = "BA_A_RARE"
-                mtype(1, 4) = "LA_A_RARE"
-                mtype(1, 5) = "FA_A_RARE"
-                mtype(1, 6) = "AA_A_RARE"
+                seal(1, 1) = "HA_A_RARE"
+                seal(1, 2) = "SA_A_RARE"
+                seal(1, 3) = "BA_A_RARE"
+                seal(1, 4) = "LA_A_RARE"
+                seal(1, 5) = "FA_A_RARE"
+                seal(1, 6) = "AA_A_RARE"
 
         End Select
     End Sub

@@ -4,7 +4,7 @@ Public Class Form3
     Dim euch As String
     Dim item As String
     Dim degree As String
-    Dim mtype As String
+    Dim seal As String
     Dim pls As String
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -137,7 +137,7 @@ Public Class Form3
                 ListBox6.Show()
         End Select
         ' The seal in use is the one the shown seal list shows, or none.
-        mtype = Nothing
+        seal = Nothing
         If ListBox6.Visible Then ListBox6_SelectedIndexChanged(ListBox6, e) Else ListBox5_SelectedIndexChanged(ListBox5, e)
     End Sub
 
@@ -145,13 +145,13 @@ Public Class Form3
         Select Case ListBox5.SelectedIndex + 1
 
             Case 1
-                mtype = "A"
+                seal = "A"
             Case 2
-                mtype = "A_RARE"
+                seal = "A_RARE"
             Case 3
-                mtype = "B_RARE"
+                seal = "B_RARE"
             Case 4
-                mtype = "C_RARE"
+                seal = "C_RARE"
 
         End Select
     End Sub
@@ -173,7 +173,7 @@ Public Class Form3
         TextBox1.Text = ""
         ' Fields not yet set are Nothing and join as empty text. Example: Euro, OneHanded,
         ' Degree1, Seal Of Star and +3 give "/MAKEITEM ITEM_EU_SWORD_01_A_RARE 3".
-        TextBox1.Text = command & euch & item & degree & mtype & pls
+        TextBox1.Text = command & euch & item & degree & seal & pls
     End Sub
 
     Private Sub ListBox3_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ListBox3.SelectedIndexChanged
@@ -207,9 +207,9 @@ Public Class Form3
         Select Case ListBox6.SelectedIndex + 1
 
             Case 1
-                mtype = "A"
+                seal = "A"
             Case 2
-                mtype = "A_RARE"
+                seal = "A_RARE"
 
 
         End Select

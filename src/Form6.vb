@@ -2,7 +2,7 @@ Public Class Form6
     ''' <summary>
     ''' Command fragments, each set only by its selection handler and joined in Button4_Click.
     ''' </summary>
-    Dim command, euch, item, degree, mtype, pls As String
+    Dim command, euch, item, degree, seal, pls As String
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ListBox3.Show()
@@ -107,20 +107,20 @@ Public Class Form6
                 ListBox6.Show()
         End Select
         ' The seal in use is the one the shown seal list shows, or none.
-        mtype = Nothing
+        seal = Nothing
         If ListBox6.Visible Then ListBox6_SelectedIndexChanged(ListBox6, e) Else ListBox5_SelectedIndexChanged(ListBox5, e)
     End Sub
 
     Private Sub ListBox5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox5.SelectedIndexChanged
         Select Case ListBox5.SelectedIndex + 1
             Case 1
-                mtype = "A"
+                seal = "A"
             Case 2
-                mtype = "A_RARE"
+                seal = "A_RARE"
             Case 3
-                mtype = "B_RARE"
+                seal = "B_RARE"
             Case 4
-                mtype = "C_RARE"
+                seal = "C_RARE"
         End Select
     End Sub
 
@@ -141,7 +141,7 @@ Public Class Form6
         ' Joins the fragments in a fixed order. Example: Euro, Eu Earring, Degree3, Seal Of Moon
         ' and +5 give "/MAKEITEM ITEM_EU_EARRING_03_B_RARE 5". A fragment never selected is
         ' Nothing and adds nothing.
-        TextBox2.Text = command & euch & item & degree & mtype & pls & vbNewLine
+        TextBox2.Text = command & euch & item & degree & seal & pls & vbNewLine
     End Sub
 
 
@@ -163,9 +163,9 @@ Public Class Form6
         ' Seal Of Nova yields the same code as Seal Of Star.
         Select Case ListBox6.SelectedIndex + 1
             Case 1
-                mtype = "A"
+                seal = "A"
             Case 2
-                mtype = "A_RARE"
+                seal = "A_RARE"
         End Select
     End Sub
 End Class
