@@ -98,12 +98,10 @@ Public Class Form10
     End Sub
 
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
-        Dim plsone As Integer
-        plsone = ListBox1.SelectedIndex
 
         ' Index 12 is "+255", which doesn't follow the index + 1 pattern, so it is written with
         ' the same leading space by hand.
-        If plsone = 12 Then
+        If ListBox1.SelectedIndex = 12 Then
             pls = " 255"
         Else
             ' Str puts a leading space before a non-negative number, e.g. index 4 gives " 5". That

@@ -157,9 +157,8 @@ Public Class Form3
     End Sub
 
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
-        Dim choice As Integer : choice = ListBox1.SelectedIndex
         ' Index 12 is "+255", the one entry whose level is not its index plus one.
-        If choice = 12 Then
+        If ListBox1.SelectedIndex = 12 Then
             pls = " 255"
         Else
             ' Str puts a leading space before a non-negative number, e.g. index 2 gives " 3". That
